@@ -26,8 +26,7 @@ Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim zeit
 
-        ' Fields are not zero-padded, so 09:05:03 shows as 9:5:3 and the text width changes.
-        zeit = Hour(Now()) & ":" & Minute(Now()) & ":" & Second(Now())
+        zeit = Format(Now(), "HH\:mm\:ss")
 
         Me.Label1.Text = zeit
         Me.Label2.Text = zeit

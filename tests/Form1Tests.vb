@@ -41,4 +41,28 @@ Public Class Form1Tests
             Assert.Equal(FormWindowState.Normal, form.WindowState)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Uhr_BothLabelsShowOneTimeAsHHmmss()
+        ' Moves local time to five o'clock, where an unpadded hour would read "5:".
+        Dim offset = (29 - Date.UtcNow.Hour) Mod 24
+        If offset > 14 Then offset -= 24
+        Environment.SetEnvironmentVariable("TZ", "Etc/GMT" & If(offset > 0, "-", "+") & Math.Abs(offset))
+        TimeZoneInfo.ClearCachedData()
+        Try
+            Using form = New Form1()
+                form.Show()
+                Dim deadline = Date.UtcNow.AddSeconds(5)
+                While form.Label1.Text = "Uhrzeit" AndAlso Date.UtcNow < deadline
+                    Application.DoEvents()
+                End While
+                Assert.Equal(form.Label1.Text, form.Label2.Text)
+                Dim shown = Date.ParseExact(form.Label1.Text, "HH\:mm\:ss", Nothing)
+                Assert.InRange((Date.Now - shown).TotalSeconds, -1, 5)
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("TZ", Nothing)
+            TimeZoneInfo.ClearCachedData()
+        End Try
+    End Sub
 End Class
