@@ -37,17 +37,15 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Each label has its own dialog, so each keeps its own last pick. On cancel, the label takes
-    ''' the dialog's current Color.
+    ''' Each label has its own dialog, so each keeps its own last pick. On cancel, the label keeps
+    ''' its colour.
     ''' </summary>
     Private Sub FarbeVonKleinerUhrzeitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FarbeVonKleinerUhrzeitToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
-        Label1.ForeColor = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() = DialogResult.OK Then Label1.ForeColor = ColorDialog1.Color
     End Sub
 
     Private Sub FarbeVonGroßerAnzeigeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FarbeVonGroßerAnzeigeToolStripMenuItem.Click
-        ColorDialog2.ShowDialog()
-        Label2.ForeColor = ColorDialog2.Color
+        If ColorDialog2.ShowDialog() = DialogResult.OK Then Label2.ForeColor = ColorDialog2.Color
     End Sub
 
     ''' <summary>

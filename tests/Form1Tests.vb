@@ -65,4 +65,43 @@ Public Class Form1Tests
             TimeZoneInfo.ClearCachedData()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub FarbeAendern_OkGivesEachLabelItsDialogsColor()
+        Using form = New Form1()
+            form.Show()
+            form.ColorDialog1.Color = Drawing.Color.Red
+            form.ColorDialog2.Color = Drawing.Color.Blue
+            PressWhenOpen("OK")
+            form.FarbeVonKleinerUhrzeitToolStripMenuItem.PerformClick()
+            PressWhenOpen("OK")
+            form.FarbeVonGroßerAnzeigeToolStripMenuItem.PerformClick()
+            Assert.Equal(Drawing.Color.Red.ToArgb(), form.Label1.ForeColor.ToArgb())
+            Assert.Equal(Drawing.Color.Blue.ToArgb(), form.Label2.ForeColor.ToArgb())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FarbeAendern_CancelKeepsTheLabelsColor()
+        Using form = New Form1()
+            form.Show()
+            Dim before = form.Label1.ForeColor
+            PressWhenOpen("Cancel", Sub() form.ColorDialog1.Color = Drawing.Color.Lime)
+            form.FarbeVonKleinerUhrzeitToolStripMenuItem.PerformClick()
+            Assert.Equal(before, form.Label1.ForeColor)
+        End Using
+    End Sub
+
+    ' Once the menu item has opened its modal dialog, runs whileOpen and presses the dialog's button.
+    Private Shared Sub PressWhenOpen(buttonText As String, Optional whileOpen As Action = Nothing)
+        Dim timer = New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim button = Application.OpenForms.Cast(Of Form)().SelectMany(Function(open) open.Controls.OfType(Of Button)()).FirstOrDefault(Function(b) b.Text = buttonText)
+                                   If button Is Nothing Then Return
+                                   timer.Dispose()
+                                   whileOpen?.Invoke()
+                                   button.PerformClick()
+                               End Sub
+        timer.Start()
+    End Sub
 End Class
